@@ -243,7 +243,7 @@ Public Class FrmAddGrade
                     g.CopyFromScreen(Me.Location, Point.Empty, bounds.Size)
                 End Using
                 Try
-                    screenshot.Save(saveFileDialog.FileName)
+                    screenshot.Save(saveFileDialog.FileName, If(saveFileDialog.FilterIndex = 2, Imaging.ImageFormat.Jpeg, Imaging.ImageFormat.Png))
                     MessageBox.Show("Screenshot saved successfully!", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Catch ex As Exception
                     MessageBox.Show("An error occurred while saving the screenshot: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
