@@ -248,6 +248,7 @@ Public Class FrmAddGrade
                 Catch ex As Exception
                     MessageBox.Show("An error occurred while saving the screenshot: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
+                screenshot.Dispose()
             End If
         End Using
 
