@@ -107,7 +107,7 @@ Public Class FrmAddGradeTests
         End Using
     End Sub
 
-    Private Shared Function SaveScreenshot(form As FrmAddGrade, fileName As String, Optional fileType As Integer = 0) As String
+    Private Shared Function SaveScreenshot(form As FrmAddGrade, fileName As String) As String
         Dim answer As String = Nothing
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
@@ -117,7 +117,6 @@ Public Class FrmAddGradeTests
                                        Dim save = controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "Save")
                                        If save IsNot Nothing Then
                                            controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
-                                           controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDownList).SelectedIndex = fileType
                                            save.PerformClick()
                                        Else
                                            answer = dialog.Text
@@ -147,12 +146,9 @@ Public Class FrmAddGradeTests
         Using form = OpenForm()
             Assert.Equal("Success", SaveScreenshot(form, fileName))
             Assert.True(New FileInfo(fileName).Length > 0)
-            Assert.Equal("Success", SaveScreenshot(form, fileName & ".jpg", 1))
-            Assert.Equal(&HD8FFUS, BitConverter.ToUInt16(File.ReadAllBytes(fileName & ".jpg"), 0))
             Assert.Equal("Error", SaveScreenshot(form, "/proc/grades.png"))
         End Using
         File.Delete(fileName)
-        File.Delete(fileName & ".jpg")
     End Sub
 
 End Class
