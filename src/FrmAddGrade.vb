@@ -117,7 +117,7 @@ Public Class FrmAddGrade
     End Sub
 
     Private Sub AddGradetoArray()
-        AryGradeAlp.Add(selectedgrade.ToString())
+        AryGradeAlp.Add(selectedgrade)
     End Sub
 
     Private Sub FindAverage()
